@@ -2,7 +2,8 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' Answers the modal dialogs that open while an action runs: each one gets the button named
-' choice where it has one, else OK. Returns the text of each message box, in order.
+' choice where it has one, else OK. Returns the text of each message box, in order (Mono's
+' MessageBox keeps it in its field msgbox_text).
 Public Module Dialogs
     Public Function Answer(ByVal action As Action, Optional ByVal choice As String = "OK") As List(Of String)
         Dim texts As New List(Of String)
