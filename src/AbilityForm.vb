@@ -185,6 +185,8 @@ Public Class AbilityForm
                 ' writes ability5.dat.
                 fileName = campaign + "\ability" + FileSelector.Items.Count.ToString + ".dat"
             Else
+                ' With no item selected there is no file to overwrite, so it fails like any other save.
+                If FileSelector.SelectedIndex = -1 Then Throw New ApplicationException("Exception Occured")
                 fileName = campaign + "\ability" + FileSelector.SelectedIndex.ToString + ".dat"
             End If
 
